@@ -36,10 +36,13 @@ Public Class Main
             Next
         End If
     End Sub
+    ' False when the last Save click's dialog was cancelled, so Button2_Click keeps the list.
+    Private ListSaved As Boolean
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim SaveSpellingListFileDialog As New SaveFileDialog
         SaveSpellingListFileDialog.Filter = "Spelling Lists (*.lst)|*.lst|All Files (*.*)|*.*"
-        If SaveSpellingListFileDialog.ShowDialog(Me) = DialogResult.OK Then
+        ListSaved = SaveSpellingListFileDialog.ShowDialog(Me) = DialogResult.OK
+        If ListSaved Then
 
             Dim Data As New List(Of String)
             For Each I As String In ListBox1.Items
@@ -71,6 +74,7 @@ Public Class Main
         Dim AskUser As MsgBoxResult = MsgBox("Do you want to save current spelling list?", MsgBoxStyle.Question Or MsgBoxStyle.Critical Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.OkCancel)
         If AskUser = MsgBoxResult.Yes Then
             Button3_Click(Nothing, EventArgs.Empty)
+            If Not ListSaved Then Return
         ElseIf AskUser = MsgBoxResult.Cancel Then
             Return
         End If
@@ -135,8 +139,8 @@ Public Class Main
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim Phrase As String = TextBox4.Text
-        Phrase.Replace(" ", "%20")
-        WebBrowser1.Navigate("http://dictionary.reference.com/search?q=" & TextBox4.Text)
+        Phrase = Uri.EscapeDataString(Phrase)
+        WebBrowser1.Navigate("http://dictionary.reference.com/search?q=" & Phrase)
     End Sub
     ''' <summary>
     ''' Replaces the designer placeholder text on the About tab with the assembly information.

@@ -40,9 +40,9 @@ Public Class MainTests
     End Function
 
     ''' <summary>
-    ''' Does what the user does, and answers each modal window that opens meanwhile in turn: a file
-    ''' dialog gets the answer typed in its file-name box and then its accept button, a message box
-    ''' gets the button with the answer's text. Returns the text of each message box.
+    ''' Does what the user does, and answers each modal window that opens meanwhile in turn: each
+    ''' gets the button with the answer's text, or else, in a file dialog, the answer typed in its
+    ''' file-name box and then its accept button. Returns the text of each message box.
     ''' </summary>
     Private Shared Function Answering(ByVal UserAction As Action, ByVal ParamArray Answers() As String) As List(Of String)
         Dim Messages As New List(Of String)
@@ -57,13 +57,14 @@ Public Class MainTests
                     Dim Answer As String = Waiting.Dequeue()
                     Dim Controls As List(Of Control) = AllControls(Dialog).ToList()
                     Dim FileNameBox As Control = Controls.FirstOrDefault(Function(C) C.GetType() Is GetType(ComboBox) AndAlso CType(C, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)
-                    If FileNameBox IsNot Nothing Then
-                        FileNameBox.Text = Answer
-                        CType(Dialog.AcceptButton, Button).PerformClick()
-                    Else
+                    Dim AnswerButton As Button = Controls.OfType(Of Button)().FirstOrDefault(Function(B) B.Text = Answer)
+                    If FileNameBox Is Nothing Then
                         Messages.Add(CStr(Dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialog)))
-                        CType(Controls.First(Function(C) TypeOf C Is Button AndAlso C.Text = Answer), Button).PerformClick()
+                    ElseIf AnswerButton Is Nothing Then
+                        FileNameBox.Text = Answer
+                        AnswerButton = CType(Dialog.AcceptButton, Button)
                     End If
+                    AnswerButton.PerformClick()
                 End Sub
             Clock.Start()
             UserAction()
@@ -119,6 +120,9 @@ Public Class MainTests
         SetList("cat")
         Dim Messages As List(Of String) = Answering(AddressOf Form.Button2.PerformClick, "Cancel")
         Assert.Equal({"Do you want to save current spelling list?"}, Messages)
+        Assert.Equal({"cat"}, ListWords())
+
+        Answering(AddressOf Form.Button2.PerformClick, "Yes", "Cancel")
         Assert.Equal({"cat"}, ListWords())
 
         Answering(AddressOf Form.Button2.PerformClick, "No")
