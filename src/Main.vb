@@ -71,7 +71,7 @@ Public Class Main
         End If
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim AskUser As MsgBoxResult = MsgBox("Do you want to save current spelling list?", MsgBoxStyle.Question Or MsgBoxStyle.Critical Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.OkCancel)
+        Dim AskUser As MsgBoxResult = MsgBox("Do you want to save current spelling list?", MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNoCancel)
         If AskUser = MsgBoxResult.Yes Then
             Button3_Click(Nothing, EventArgs.Empty)
             If Not ListSaved Then Return
